@@ -291,6 +291,7 @@ Partial Class Main
         '
         'PatientsDataGridView
         '
+        Me.PatientsDataGridView.AllowUserToAddRows = False
         Me.PatientsDataGridView.AutoGenerateColumns = False
         Me.PatientsDataGridView.BackgroundColor = System.Drawing.Color.SteelBlue
         Me.PatientsDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

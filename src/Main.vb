@@ -27,7 +27,7 @@ Public Class Main
             End If
 
             ' The semicolons stand in for colons, which Windows file names cannot hold.
-            bitmap.Save(Application.StartupPath & "\Errors\" & Date.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            bitmap.Save(Application.StartupPath & "/Errors/" & Date.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
         Catch ex As Exception
             ' A failed capture is only logged here. Errormsg still goes on to write its own line.
             IO.File.AppendAllText(Application.StartupPath & "\Errors.txt", Date.Now.ToString("dd-MM-yyyy hh;mm;ss") & " : " & ex.Message & vbNewLine)

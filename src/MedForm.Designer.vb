@@ -240,6 +240,7 @@ Partial Class MedForm
         '
         'MedicinesDataGridView
         '
+        Me.MedicinesDataGridView.AllowUserToAddRows = False
         Me.MedicinesDataGridView.AutoGenerateColumns = False
         Me.MedicinesDataGridView.BackgroundColor = System.Drawing.SystemColors.ActiveCaption
         Me.MedicinesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize

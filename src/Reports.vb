@@ -1,0 +1,3 @@
+Public Class Reports
+
+End Class
