@@ -150,7 +150,7 @@ Public Class DetailsAdd
                                                                   , Decimal.Parse(USText.Text) _
                                                                   , Decimal.Parse(ERTPrice.Text))
                     MsgBox("Details were added successfully!", MsgBoxStyle.Information, "Details")
-                    Me.Dispose()
+                    Me.Close()
                 End If
             Else
                 If TypeText.Text = "" Then MsgBox("Please, Specify the type first") : Exit Sub
@@ -181,7 +181,7 @@ Public Class DetailsAdd
                                                                   , Trim(Replace(UDHText.Text, "'", "''")) _
                                                                   , My.Forms.DetailsForm.SelectDetailsDataGridView.CurrentRow.Cells("DetailsIDColumn").Value)
                     MsgBox("Details were Edited successfully!", MsgBoxStyle.Information, "Details")
-                    Me.Dispose()
+                    Me.Close()
                 End If
             End If
         Catch ex As Exception
@@ -382,7 +382,7 @@ Public Class DetailsAdd
     ''' </summary>
     Private Sub DetailsAdd_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape Then
-            If MessageBox.Show("Are you sure you want to close add form?", "Exit", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then Me.Dispose()
+            If MessageBox.Show("Are you sure you want to close add form?", "Exit", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then Me.Close()
         End If
         If e.KeyCode = Keys.F1 Then
             MedButton.PerformClick()
@@ -426,7 +426,7 @@ Public Class DetailsAdd
                     USText.Text = detailsrow(0).Item("UltrasonicPrice").ToString
                     ERTPrice.Text = detailsrow(0).Item("ertprice").ToString
                     ExaminationText.Text = detailsrow(0).Item("Examination").ToString
-                Else : MsgBox("Please, make sure you saved before editing!") : Me.Dispose() : Exit Sub
+                Else : MsgBox("Please, make sure you saved before editing!") : Me.Close() : Exit Sub
                 End If
             Else : Me.Text = "Add" : AddButton.Text = "Add"
             End If

@@ -114,6 +114,7 @@ Friend Module Dialogs
     ''' <summary>Queues answers: a button's text to click, or an action on the dialog.</summary>
     Friend Sub Answer(ByVal ParamArray answers() As Object)
         Seen.Clear()
+        Failures.Clear()
         Handled.RemoveWhere(Function(f) f.IsDisposed)
         Dialogs.Answers.Clear()
         For Each item As Object In answers
@@ -122,17 +123,26 @@ Friend Module Dialogs
                 Dialogs.Answers.Enqueue(Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick())
             Else
                 Dim action As [Delegate] = CType(item, [Delegate])
-                Dialogs.Answers.Enqueue(Sub(f) action.DynamicInvoke(f))
+                Dialogs.Answers.Enqueue(Sub(f)
+                                            Try
+                                                action.DynamicInvoke(f)
+                                            Catch ex As Reflection.TargetInvocationException
+                                                Failures.Add(ex.InnerException)
+                                                f.Close()
+                                            End Try
+                                        End Sub)
             End If
         Next
     End Sub
 
-    ''' <summary>The answers queued and not yet used.</summary>
-    Friend ReadOnly Property Unused As Integer
-        Get
-            Return Answers.Count
-        End Get
-    End Property
+    ''' <summary>Exceptions that the actions queued as answers threw.</summary>
+    Friend ReadOnly Failures As New List(Of Exception)
+
+    ''' <summary>Fails the test when a queued answer was not used or one of them threw.</summary>
+    Friend Sub Check()
+        Assert.That(Failures, [Is].Empty)
+        Assert.That(Answers.Count, [Is].EqualTo(0), "every expected dialog came")
+    End Sub
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
@@ -157,11 +167,19 @@ Friend Module Ui
     ''' <summary>Raises a protected event method such as OnKeyDown with its arguments.</summary>
     Friend Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {args.GetType()}, Nothing).Invoke(target, New Object() {args})
-        Application.DoEvents()
+        ' A dialog that the event closed must end its own loop first, or Mono's loop misses its end.
+        If Not (TypeOf target Is Control AndAlso CType(target, Control).IsDisposed) Then Application.DoEvents()
     End Sub
 
     Friend Sub Press(ByVal target As Control, ByVal keys As Keys)
         Raise(target, "OnKeyDown", New KeyEventArgs(keys))
+    End Sub
+
+    ''' <summary>Opens a control's context menu as the context menu key does.</summary>
+    Friend Sub OpenContextMenu(ByVal target As Control)
+        Dim message As Message = Message.Create(target.Handle, &H7B, target.Handle, New IntPtr(-1))
+        target.GetType().GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {message})
+        Application.DoEvents()
     End Sub
 
     Friend Sub MiddleClickHeader(ByVal grid As DataGridView, ByVal column As Integer)
