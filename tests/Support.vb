@@ -126,8 +126,8 @@ Friend Module Dialogs
                 Dialogs.Answers.Enqueue(Sub(f)
                                             Try
                                                 action.DynamicInvoke(f)
-                                            Catch ex As Reflection.TargetInvocationException
-                                                Failures.Add(ex.InnerException)
+                                            Catch ex As Exception
+                                                Failures.Add(If(ex.InnerException, ex))
                                                 f.Close()
                                             End Try
                                         End Sub)
