@@ -32,7 +32,7 @@ Public Class Setup
         Dim deadline As Date = Date.Now.AddSeconds(30)
         Do
             Try
-                Using client As New TcpClient("127.0.0.1", port)
+                Using client As New TcpClient("localhost", port)
                 End Using
                 Exit Do
             Catch ex As SocketException When Date.Now < deadline
