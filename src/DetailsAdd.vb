@@ -159,10 +159,11 @@ Public Class DetailsAdd
                 Next
                 If MessageBox.Show("You are about To edit these details" & vbNewLine & _
                                    "Are you sure you want To proceed?", "Details", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
-                    ' The last argument is the DetailsIDColumn value of the grid's current row,
+                    ' The first argument keeps the visit's own Code (code is 0 in the all-patients
+                    ' list). The last argument is the DetailsIDColumn value of the grid's current row,
                     ' and it selects the record to change. The grid's current row must still be
                     ' the visit loaded in DetailsAdd_Load.
-                    My.Forms.DetailsForm.DetailsTableAdapter1.Update(My.Forms.DetailsForm.code, AddDate.Value _
+                    My.Forms.DetailsForm.DetailsTableAdapter1.Update(My.Forms.DetailsForm.SelectDetailsDataGridView.CurrentRow.Cells("DetailsCodeColumn").Value, AddDate.Value _
                                                                   , Trim(Replace(TypeText.Text, "'", "''")) _
                                                                   , Trim(Replace(ComplainText.Text, "'", "''")) _
                                                                   , Val(WeightText.Text) _
@@ -271,13 +272,13 @@ Public Class DetailsAdd
     End Sub
     Private Sub ComplainText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ComplainText.KeyDown
         ' Ctrl+Enter returns without handling, so the key goes on to the box itself. Plain Enter
-        ' moves focus to the next field and is marked handled. The other multi-line boxes follow
-        ' the same rule.
+        ' moves focus to the next field and its key press is suppressed, so it leaves no new line.
+        ' The other multi-line boxes follow the same rule.
         If e.Modifiers = Keys.Control And e.KeyCode = Keys.Enter Then
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             HistoryText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub HistoryText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles HistoryText.KeyDown
@@ -285,7 +286,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             UDHText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub UDHText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles UDHText.KeyDown
@@ -293,7 +294,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             WeightText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub WeightText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles WeightText.KeyDown
@@ -311,7 +312,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             LabText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub LabText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles LabText.KeyDown
@@ -319,7 +320,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             ImageText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub ImageText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ImageText.KeyDown
@@ -327,7 +328,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             DiagnosticsText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub DiagnosticsText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DiagnosticsText.KeyDown
@@ -335,7 +336,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             TreatmentText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub TreatmentText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TreatmentText.KeyDown
@@ -343,7 +344,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             PriceText.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub PriceText_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PriceText.KeyDown
@@ -366,7 +367,7 @@ Public Class DetailsAdd
             Exit Sub
         ElseIf e.KeyCode = Keys.Enter Then
             ERTPrice.Focus()
-            e.Handled = True
+            e.SuppressKeyPress = True
         End If
     End Sub
     Private Sub ERTPrice_KeyDown(sender As Object, e As KeyEventArgs) Handles ERTPrice.KeyDown
@@ -391,6 +392,11 @@ Public Class DetailsAdd
 
 
     Private Sub DetailsAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono's TextBox shows its own edit menu while its ContextMenu is unset, and
+        ' GetLastDataContext only once it is set to Nothing. On .NET it is Nothing already.
+        For Each ctrltext As TextBox In Me.Controls.OfType(Of TextBox)()
+            ctrltext.ContextMenu = Nothing
+        Next
         ' Edit mode needs both a grid selection in DetailsForm and DetailsEditButton.Tag = "T".
         ' With a selection but no "T" the form is in Add mode. With no selection neither branch
         ' runs, and the designer captions "Add" remain.

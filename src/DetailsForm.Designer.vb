@@ -306,6 +306,7 @@ Partial Class DetailsForm
         Me.SelectDetailsToolStripSearchWith.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.SelectDetailsToolStripSearchWith.Name = "SelectDetailsToolStripSearchWith"
         Me.SelectDetailsToolStripSearchWith.Size = New System.Drawing.Size(100, 25)
+        Me.SelectDetailsToolStripSearchWith.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripLabel5
         '

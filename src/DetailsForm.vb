@@ -25,6 +25,8 @@ Public Class DetailsForm
             ' Validate and EndEdit push a cell edit still in progress into the DataSet. Without
             ' them UpdateAll would skip that edit.
             Me.Validate()
+            ' Mono does not implement Validate, so the grid's own EndEdit commits the cell there.
+            Me.SelectDetailsDataGridView.EndEdit()
             Me.SelectDetailsBindingSource.EndEdit()
             Me.TableAdapterManager1.UpdateAll(Me.RaldeTraDataDataSet)
             ' Both tables are refilled after the save so the grid matches the database.
@@ -43,6 +45,9 @@ Public Class DetailsForm
     ''' focus.
     ''' </summary>
     Private Sub DetailsForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F5 Then
+            RefreshButton.PerformClick()
+        End If
         If e.KeyCode = Keys.F1 Then
             If BindingNavigatorAddNewItem.Enabled Then
                 BindingNavigatorAddNewItem.PerformClick()
@@ -174,6 +179,11 @@ Public Class DetailsForm
 
     End Sub
 
+    Private Sub SelectDetailsToolStripSearchBy_KeyDown(sender As Object, e As KeyEventArgs) Handles SelectDetailsToolStripSearchBy.KeyDown
+        ' Enter's character unselects the list's item under Mono, and the next arrow key only finds it again.
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
+    End Sub
+
     Private Sub RemoveFilterToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoveFilterToolStripMenuItem.Click
         SelectDetailsBindingSource.RemoveFilter()
     End Sub
@@ -247,6 +257,8 @@ Public Class DetailsForm
     End Sub
 
     Private Sub RefreshButton_Click(sender As Object, e As EventArgs) Handles RefreshButton.Click
+        ' The reload drops an open cell edit, which Mono's grid would write into another row.
+        SelectDetailsDataGridView.CancelEdit()
         SelectDetailsTableAdapter1.Fill(RaldeTraDataDataSet.SelectDetails, code)
     End Sub
 
@@ -360,11 +372,42 @@ Public Class DetailsForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid starts editing where .NET's does not: on a mouse press on the current cell and
+    ''' on a Ctrl shortcut's letter, pressed or released. A list reset while it edits breaks its rows.
+    ''' </summary>
+    Private Sub SelectDetailsDataGridView_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles SelectDetailsDataGridView.CellBeginEdit
+        e.Cancel = (MouseButtons <> MouseButtons.None Or ModifierKeys.HasFlag(Keys.Control)) And Type.GetType("Mono.Runtime") IsNot Nothing
+    End Sub
+
+    Private Sub DetailsForm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+        e.Handled = SelectDetailsDataGridView.Focused And Type.GetType("Mono.Runtime") IsNot Nothing
+    End Sub
+
+    Private Sub SelectDetailsDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles SelectDetailsDataGridView.EditingControlShowing
+        ' Mono's grid keeps the keys typed in a cell from KeyPreview; each new cell editor hands them on.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler e.Control.KeyDown, AddressOf DetailsForm_KeyDown
+    End Sub
+
+    Private Sub SelectDetailsDataGridView_ControlRemoved(sender As Object, e As ControlEventArgs) Handles SelectDetailsDataGridView.ControlRemoved
+        ' Mono's grid drops its cell editor when Escape cancels an edit, and the focus with it.
+        If e.Control.Focused Then SelectDetailsDataGridView.Focus()
+    End Sub
+
+    ' Mono's grid sorts on a header click of any button, .NET's on the left one only: a middle
+    ' click puts back the sort that was there before it.
+    Dim headersort As String
+
+    Private Sub SelectDetailsDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles SelectDetailsDataGridView.MouseDown
+        headersort = SelectDetailsBindingSource.Sort
+    End Sub
+
     Private Sub SelectDetailsDataGridView_ColumnHeaderMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles SelectDetailsDataGridView.ColumnHeaderMouseClick
         ' A middle click hides a column. Only the Hide menu can show it again.
         If e.Button = System.Windows.Forms.MouseButtons.Middle Then
             Try
                 SelectDetailsDataGridView.Columns(e.ColumnIndex).Visible = False
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then SelectDetailsBindingSource.Sort = headersort
             Catch
 
             End Try

@@ -262,6 +262,7 @@ Partial Class Main
         Me.PatientToolStripSearchWith.Font = New System.Drawing.Font("Segoe UI", 9.0!)
         Me.PatientToolStripSearchWith.Name = "PatientToolStripSearchWith"
         Me.PatientToolStripSearchWith.Size = New System.Drawing.Size(100, 25)
+        Me.PatientToolStripSearchWith.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripLabel5
         '

@@ -16,11 +16,13 @@ Public Class Main
         Try
             ' Create a bitmap of the form in memory
             Dim ar As Rectangle = Screen.PrimaryScreen.Bounds
+            ' Only the part of the form that lies on the screen can be copied from it.
+            ar.Intersect(Me.Bounds)
             Dim bitmap As New Bitmap(Me.Width, Me.Height, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
             Dim g As Graphics = Graphics.FromImage(bitmap)
             ' This copies screen pixels at the form's position, so any window lying over the form
             ' is captured too.
-            g.CopyFromScreen(Me.Bounds.X, Me.Bounds.Y, 0, 0, Me.Bounds.Size, CopyPixelOperation.SourceCopy)
+            g.CopyFromScreen(ar.X, ar.Y, 0, 0, ar.Size, CopyPixelOperation.SourceCopy)
             ' Save the bitmap to the desired path & file
             If My.Computer.FileSystem.DirectoryExists(Application.StartupPath & "\Errors\") = False Then
                 Directory.CreateDirectory(Application.StartupPath & "\Errors\")
@@ -43,9 +45,13 @@ Public Class Main
     Private Sub PatientsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientsBindingNavigatorSaveItem.Click
         Try
             ' Validate commits the grid's open cell edit and EndEdit pushes the current row into
-            ' the DataSet. Without both, the row being edited is not saved.
+            ' the DataSet. Without both, the row being edited is not saved. Mono does not implement
+            ' Validate, so the grid's own EndEdit commits the cell there.
             Me.Validate()
+            Me.PatientsDataGridView.EndEdit()
             Me.PatientsBindingSource.EndEdit()
+            ' Rebinds the grid once this is done: under Mono it shows a committed new row twice.
+            BackgroundWorker1.RunWorkerAsync()
             Me.TableAdapterManager.UpdateAll(Me.RaldeTraDataDataSet)
         Catch ex As Exception
             Errormsg(ex)
@@ -56,7 +62,9 @@ Public Class Main
 
     Private Sub RefreshButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         Try
-            ' ClearBeforeFill is True, so this reload discards unsaved edits.
+            ' ClearBeforeFill is True, so this reload discards unsaved edits. The open cell's edit
+            ' goes first, or Mono's grid writes it into another row.
+            PatientsDataGridView.CancelEdit()
             Me.PatientsTableAdapter.Fill(Me.RaldeTraDataDataSet.Patients)
             Me.PatientsBindingSource.MoveLast()
 
@@ -152,6 +160,11 @@ Public Class Main
 
         End Try
 
+    End Sub
+
+    Private Sub PatientToolStripSearchBy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles PatientToolStripSearchBy.KeyDown
+        ' Enter's character unselects the list's item under Mono, and the next arrow key only finds it again.
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_EnabledChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.EnabledChanged
@@ -295,10 +308,41 @@ Public Class Main
         PatientsDataGridView.DataSource = PatientsBindingSource
     End Sub
 
+    ''' <summary>
+    ''' Mono's grid starts editing where .NET's does not: on a mouse press on the current cell and
+    ''' on a Ctrl shortcut's letter, pressed or released. A list reset while it edits breaks its rows.
+    ''' </summary>
+    Private Sub PatientsDataGridView_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles PatientsDataGridView.CellBeginEdit
+        e.Cancel = (MouseButtons <> MouseButtons.None Or ModifierKeys.HasFlag(Keys.Control)) And Type.GetType("Mono.Runtime") IsNot Nothing
+    End Sub
+
+    Private Sub Main_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        e.Handled = PatientsDataGridView.Focused And Type.GetType("Mono.Runtime") IsNot Nothing
+    End Sub
+
+    Private Sub PatientsDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles PatientsDataGridView.EditingControlShowing
+        ' Mono's grid keeps the keys typed in a cell from KeyPreview; each new cell editor hands them on.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler e.Control.KeyDown, AddressOf Main_KeyDown
+    End Sub
+
+    Private Sub PatientsDataGridView_ControlRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles PatientsDataGridView.ControlRemoved
+        ' Mono's grid drops its cell editor when Escape cancels an edit, and the focus with it.
+        If e.Control.Focused Then PatientsDataGridView.Focus()
+    End Sub
+
+    ' Mono's grid sorts on a header click of any button, .NET's on the left one only: a middle
+    ' click puts back the sort that was there before it.
+    Dim headersort As String
+
+    Private Sub PatientsDataGridView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PatientsDataGridView.MouseDown
+        headersort = PatientsBindingSource.Sort
+    End Sub
+
     Private Sub PatientsDataGridView_ColumnHeaderMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles PatientsDataGridView.ColumnHeaderMouseClick
         If e.Button = System.Windows.Forms.MouseButtons.Middle Then
             Try
                 PatientsDataGridView.Columns(e.ColumnIndex).Visible = False
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then PatientsBindingSource.Sort = headersort
 
             Catch
             End Try

@@ -224,6 +224,7 @@ Partial Class MedForm
         '
         Me.SelectDetailsToolStripSearchWith.Name = "SelectDetailsToolStripSearchWith"
         Me.SelectDetailsToolStripSearchWith.Size = New System.Drawing.Size(100, 25)
+        Me.SelectDetailsToolStripSearchWith.TextBox.MinimumSize = New System.Drawing.Size(100, 0)
         '
         'ToolStripLabel5
         '

@@ -1,10 +1,14 @@
 Public Class MedForm
 
     Private Sub MedicinesBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MedicinesBindingNavigatorSaveItem.Click
-        ' Commits any pending grid edit before UpdateAll writes the changes.
+        ' Commits any pending grid edit before UpdateAll writes the changes. Mono does not
+        ' implement Validate, so the grid's own EndEdit commits the cell there.
         Me.Validate()
+        Me.MedicinesDataGridView.EndEdit()
         Me.MedicinesBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.RaldeTraDataDataSet)
+        ' The reload rebuilds the grid, which under Mono shows a committed new row twice.
+        Me.MedicinesTableAdapter.Fill(Me.RaldeTraDataDataSet.Medicines)
 
     End Sub
 
@@ -34,6 +38,11 @@ Public Class MedForm
         Catch
 
         End Try
+    End Sub
+
+    Private Sub SelectDetailsToolStripSearchBy_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles SelectDetailsToolStripSearchBy.KeyDown
+        ' Enter's character unselects the list's item under Mono, and the next arrow key only finds it again.
+        If e.KeyCode = Keys.Enter Then e.SuppressKeyPress = True
     End Sub
 
     Private Sub TypeItButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TypeItButton.Click, MedicinesDataGridView.MouseDoubleClick

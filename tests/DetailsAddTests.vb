@@ -78,6 +78,10 @@ Public Class DetailsAddTests
                         seen.Add(add.ActiveControl.Name)
                         add.TypeText.Text = ""
                         Press(add.TypeText, Keys.Enter)
+                        Dim enter As New KeyEventArgs(Keys.Enter), controlEnter As New KeyEventArgs(Keys.Control Or Keys.Enter)
+                        Raise(add.ComplainText, "OnKeyDown", enter)
+                        Raise(add.HistoryText, "OnKeyDown", controlEnter)
+                        seen.Add(enter.SuppressKeyPress & "/" & controlEnter.SuppressKeyPress)
                         add.AddDate.Value = New Date(2020, 1, 1)
                         add.CurrentDateAndTimeToolStripMenuItem.PerformClick()
                         seen.Add(CStr(Math.Abs((add.AddDate.Value - Date.Now).TotalSeconds) < 5))
@@ -86,7 +90,7 @@ Public Class DetailsAddTests
                         Press(add, Keys.Escape)
                         seen.Add(CStr(add.IsDisposed))
                     End Sub, "OK", "No", "Yes")
-        Assert.That(seen, [Is].EqualTo({"زيارة||0|0", "TypeText", "ComplainText", "True", "False", "True"}))
+        Assert.That(seen, [Is].EqualTo({"زيارة||0|0", "TypeText", "ComplainText", "True/False", "True", "False", "True"}))
         Assert.That(Dialogs.Seen.Skip(1), [Is].EqualTo({"Type missing: Please, Specify the type!", "Exit: Are you sure you want to close add form?", "Exit: Are you sure you want to close add form?"}))
     End Sub
 
@@ -104,7 +108,12 @@ Public Class DetailsAddTests
                         add.GetLastDataToolStripMenuItem.PerformClick()
                         add.GetLastDataContext.Close()
                         seen.Add(add.ComplainText.Text & "|" & add.DiagnosticsText.Text)
+                        add.USText.Text = "0"
+                        OpenContextMenu(add.USText)
+                        add.GetLastDataToolStripMenuItem.PerformClick()
+                        add.GetLastDataContext.Close()
+                        seen.Add(add.USText.Text & "|" & add.DiagnosticsText.Text)
                     End Sub)
-        Assert.That(seen, [Is].EqualTo({"مراجعة|cough|cold|0.0000|30.0000|flu before|none", "cough|kept"}))
+        Assert.That(seen, [Is].EqualTo({"مراجعة|cough|cold|0.0000|30.0000|flu before|none", "cough|kept", "30.0000|kept"}))
     End Sub
 End Class

@@ -82,18 +82,30 @@ Public Class DetailsFormTests
         Assert.That(loaded, [Is].EqualTo("Edit|زيارة|headache|70.50|150.0000|50.0000|aspirin"))
         Assert.That(Db.Query("SELECT Price, TotalPrice FROM Details WHERE Complain = 'headache'").Rows(0).ItemArray, [Is].EqualTo(New Object() {100D, 150D}))
         Assert.That(Column(Grid, "DetailsTotalPriceColumn"), [Is].EqualTo({"150.0000", "30.0000"}))
+        ' From the all-patients list the visit keeps its patient, and the list stays whole.
+        Press(Forms.Main, Keys.F2)
+        SelectVisit("back pain")
+        Dialogs.Answer(Sub(f As Global.RaldeTra.DetailsAdd)
+                           f.PriceText.Text = "100"
+                           f.AddButton.PerformClick()
+                       End Sub, "Yes", "OK")
+        Press(Details, Keys.F2)
+        Assert.That(Db.Query("SELECT Code, TotalPrice FROM Details WHERE Complain = 'back pain'").Rows(0).ItemArray, [Is].EqualTo(New Object() {2, 100D}))
+        Assert.That(Complains(), [Is].EqualTo({"headache", "cough", "back pain"}))
     End Sub
 
     <Test>
     Public Sub SaveWritesGridEditsAndDeletions()
         SelectVisit("headache")
         Dim visit As DataRowView = CType(Details.SelectDetailsBindingSource.Current, DataRowView)
-        visit("Complain") = "migraine"
         visit("Price") = 120D
         visit.EndEdit()
         SelectVisit("cough")
         Details.BindingNavigatorDeleteItem.PerformClick()
-        Press(Details, Keys.Control Or Keys.S)
+        SelectVisit("headache")
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = "migraine"
+        Press(Grid.EditingControl, Keys.Control Or Keys.S)
         Assert.That(Db.Query("SELECT Complain, TotalPrice FROM Details WHERE Code = 1").Rows.Cast(Of DataRow)().Select(Function(r) r.ItemArray), [Is].EqualTo({New Object() {"migraine", 170D}}))
         Assert.That(Complains(), [Is].EqualTo({"migraine"}))
         Assert.That(Details.RaldeTraDataDataSet.Details.Rows.Count, [Is].EqualTo(2))
@@ -133,9 +145,10 @@ Public Class DetailsFormTests
         Assert.That(Details.LabResultsToolStripMenuItem.Checked And Not Details.TypeToolStripMenuItem.Checked, [Is].True)
         Details.LabResultsToolStripMenuItem.PerformClick()
         Assert.That(Details.DetailsLabResultsColumn.Visible, [Is].True)
-        MiddleClickHeader(Grid, Details.DetailsTypeColumn.Index)
-        Assert.That(Details.DetailsTypeColumn.Visible, [Is].False)
-        Details.DetailsTypeColumn.Visible = True
+        MiddleClickHeader(Grid, Details.DetailsComplainColumn.Index)
+        Assert.That(Details.DetailsComplainColumn.Visible, [Is].False)
+        Details.DetailsComplainColumn.Visible = True
+        Assert.That(Complains(), [Is].EqualTo({"headache", "cough"}), "a middle click does not sort")
         Details.SelectDetailsToolStripSearchBy.SelectedItem = "Complain"
         SelectVisit("cough")
         Details.SellContextTypeThisButton.PerformClick()
@@ -144,6 +157,10 @@ Public Class DetailsFormTests
         Db.AddVisit(1, New Date(2026, 12, 12), "Type", "مراجعة", "Complain", "fever")
         Details.RefreshButton.PerformClick()
         Assert.That(Complains(), [Is].EqualTo({"headache", "cough", "fever"}))
+        Press(Forms.Main, Keys.F2)
+        Db.AddVisit(2, New Date(2026, 12, 13), "Type", "مراجعة", "Complain", "flu")
+        Press(Details, Keys.F5)
+        Assert.That(Complains(), [Is].EquivalentTo({"headache", "cough", "back pain", "fever", "flu"}), "F5 in the all-patients list")
     End Sub
 
     <Test>

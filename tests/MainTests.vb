@@ -62,15 +62,20 @@ Public Class MainTests
         added("Code") = 4
         added("Name") = "Omar"
         Main.PatientsBindingSource.EndEdit()
-        Dim changed As DataRowView = CType(Main.PatientsBindingSource(0), DataRowView)
-        changed("Name") = "Ali H."
-        changed.EndEdit()
         Main.PatientsBindingSource.Position = 1
         Main.BindingNavigatorDeleteItem.PerformClick()
-        Press(Main, Keys.Control Or Keys.S)
+        ' A name still being typed in its cell when Ctrl+S comes is saved too.
+        Grid.CurrentCell = Grid.Rows(0).Cells("PatientNameColumn")
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = "Ali H."
+        Press(Grid.EditingControl, Keys.Control Or Keys.S)
         Dim rows As DataTable = Db.Query("SELECT Code, Name FROM Patients ORDER BY Code")
         Assert.That(rows.Rows.Cast(Of DataRow)().Select(Function(r) r("Code") & " " & r("Name")), [Is].EqualTo({"1 Ali H.", "3 Sara Ali", "4 Omar"}))
         Assert.That(Dialogs.Seen, [Is].Empty)
+        Do While Main.BackgroundWorker1.IsBusy
+            Application.DoEvents()
+        Loop
+        Assert.That(Names(), [Is].EqualTo("Ali H.;Sara Ali;Omar"), "the grid lists the saved patients once each")
     End Sub
 
     <Test>
@@ -95,13 +100,20 @@ Public Class MainTests
         Dim unsaved As DataRowView = CType(Main.PatientsBindingSource(0), DataRowView)
         unsaved("Name") = "unsaved"
         unsaved.EndEdit()
-        Main.RefreshButton.PerformClick()
+        Grid.CurrentCell = Grid.Rows(0).Cells("PatientNameColumn")
+        Grid.BeginEdit(True)
+        Grid.EditingControl.Text = "typed"
+        Press(Grid.EditingControl, Keys.F5)
         Assert.That(Names(), [Is].EqualTo("Ali Hassan;Mona O'Brien;Sara Ali;Omar"))
         Assert.That(Main.PatientsBindingSource.Position, [Is].EqualTo(3))
     End Sub
 
     <Test>
     Public Sub SearchFiltersByCodeNameAndMobileNumber()
+        Assert.That(Main.PatientToolStripSearchWith.Width, [Is].EqualTo(100), "the search box keeps its width")
+        Dim enter As New KeyEventArgs(Keys.Enter)
+        Raise(Main.PatientToolStripSearchBy, "OnKeyDown", enter)
+        Assert.That(enter.SuppressKeyPress, "Enter's character would unselect the By item under Mono")
         Search("Code", "2")
         Assert.That(Names(), [Is].EqualTo("Mona O'Brien"))
         Search("Code", "2x")
@@ -134,9 +146,10 @@ Public Class MainTests
         Dialogs.Answer("OK")
         Main.SellContextTypeThisButton.PerformClick()
         Assert.That(Dialogs.Seen, [Is].EqualTo({"RaldeTra: Please choose one cell !"}))
-        MiddleClickHeader(Grid, 3)
-        Assert.That(Main.PatientMobileNumColumn.Visible, [Is].False)
-        Main.PatientMobileNumColumn.Visible = True
+        MiddleClickHeader(Grid, Main.PatientJobColumn.Index)
+        Assert.That(Main.PatientJobColumn.Visible, [Is].False)
+        Assert.That(Names(), [Is].EqualTo("Ali Hassan;Mona O'Brien;Sara Ali"), "a middle click does not sort")
+        Main.PatientJobColumn.Visible = True
     End Sub
 
     <Test>
@@ -168,6 +181,9 @@ Public Class MainTests
         Dim folder As String = Application.StartupPath
         Dim started As Date = Date.Now.AddSeconds(-1)
         Db.AddPatient(9, "Hidden", "0199", "Nurse", "Single", 20)
+        ' The window reaches past the screen, as a maximized one does under a window manager.
+        Main.WindowState = FormWindowState.Normal
+        Main.Bounds = Rectangle.Inflate(Screen.PrimaryScreen.Bounds, 8, 8)
         Main.BindingNavigatorAddNewItem.PerformClick()
         Grid.CurrentCell = Grid.Rows(3).Cells("PatientCodeColumn")
         CType(Main.PatientsBindingSource.Current, DataRowView)("Code") = 9
@@ -177,6 +193,7 @@ Public Class MainTests
         Assert.That(Dialogs.Seen.Single(), Does.Contain("There was an error occured").And.Contain("UNIQUE constraint failed: Patients.Code"))
         Assert.That(File.ReadAllText(folder & "/Errors.txt"), Does.Contain(" : Abort due to constraint violation"))
         Dim shots As String() = Directory.GetFiles(folder & "/Errors", "*.jpeg").Where(Function(f) File.GetLastWriteTime(f) >= started).ToArray()
+        Main.WindowState = FormWindowState.Maximized
         Assert.That(shots, [Is].Not.Empty)
         For Each shot As String In shots
             File.Delete(shot)

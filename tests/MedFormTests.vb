@@ -44,12 +44,13 @@ Public Class MedFormTests
                           added("Name") = "Augmentin"
                           added("Ingredients") = "amoxicillin"
                           med.MedicinesBindingSource.EndEdit()
-                          Dim changed As DataRowView = CType(med.MedicinesBindingSource(0), DataRowView)
-                          changed("Ingredients") = "paracetamol 500"
-                          changed.EndEdit()
                           SelectCell(med.MedicinesDataGridView, 1, "MedName")
                           med.BindingNavigatorDeleteItem.PerformClick()
+                          SelectCell(med.MedicinesDataGridView, 0, "MedIngredient")
+                          med.MedicinesDataGridView.BeginEdit(True)
+                          med.MedicinesDataGridView.EditingControl.Text = "paracetamol 500"
                           med.MedicinesBindingNavigatorSaveItem.PerformClick()
+                          seen.Add(Names(med))
                           med.SelectDetailsToolStripSearchBy.SelectedItem = "Ingredients"
                           med.SelectDetailsToolStripSearchWith.Text = "AMOX"
                           seen.Add(Names(med))
@@ -59,7 +60,7 @@ Public Class MedFormTests
                           med.SelectDetailsToolStripSearchWith.Text = ""
                           seen.Add(Names(med))
                       End Sub)
-        Assert.That(seen, [Is].EqualTo({"Panadol;Brufen", "Augmentin", "Panadol", "Panadol;Augmentin"}))
+        Assert.That(seen, [Is].EqualTo({"Panadol;Brufen", "Panadol;Augmentin", "Augmentin", "Panadol", "Panadol;Augmentin"}))
         Dim saved As DataTable = Db.Query("SELECT Name, Ingredients FROM Medicines ORDER BY Id")
         Assert.That(saved.Rows.Cast(Of DataRow)().Select(Function(r) r(0) & ":" & r(1)), [Is].EqualTo({"Panadol:paracetamol 500", "Augmentin:amoxicillin"}))
     End Sub

@@ -183,6 +183,8 @@ Friend Module Ui
     End Sub
 
     Friend Sub MiddleClickHeader(ByVal grid As DataGridView, ByVal column As Integer)
+        Dim header As Rectangle = grid.GetCellDisplayRectangle(column, -1, False)
+        Raise(grid, "OnMouseDown", New MouseEventArgs(MouseButtons.Middle, 1, header.X + 5, header.Y + 5, 0))
         Raise(grid, "OnColumnHeaderMouseClick", New DataGridViewCellMouseEventArgs(column, -1, 5, 5, New MouseEventArgs(MouseButtons.Middle, 1, 5, 5, 0)))
     End Sub
 

@@ -84,7 +84,8 @@ Namespace RaldeTraDataDataSetTableAdapters
         End Sub
 
         Public Overloads Overridable Function Fill(ByVal dataTable As RaldeTraDataDataSet.SelectDetailsDataTable, ByVal Code As Global.System.Nullable(Of Integer)) As Integer
-            If (Code.HasValue = True) Then
+            ' 0, the code of the all-patients list (DetailsForm.code), gives every patient's visits as Nothing does.
+            If (Code.GetValueOrDefault() <> 0) Then
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(Code.Value, Integer)
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = Global.System.DBNull.Value
