@@ -377,16 +377,16 @@ Public Class DetailsForm
     ''' on a Ctrl shortcut's letter, pressed or released. A list reset while it edits breaks its rows.
     ''' </summary>
     Private Sub SelectDetailsDataGridView_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles SelectDetailsDataGridView.CellBeginEdit
-        e.Cancel = (MouseButtons <> MouseButtons.None Or ModifierKeys.HasFlag(Keys.Control)) And Type.GetType("Mono.Runtime") IsNot Nothing
+        e.Cancel = (MouseButtons <> MouseButtons.None Or ModifierKeys.HasFlag(Keys.Control)) And Main.OnMono
     End Sub
 
     Private Sub DetailsForm_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        e.Handled = SelectDetailsDataGridView.Focused And Type.GetType("Mono.Runtime") IsNot Nothing
+        e.Handled = SelectDetailsDataGridView.Focused And Main.OnMono
     End Sub
 
     Private Sub SelectDetailsDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles SelectDetailsDataGridView.EditingControlShowing
         ' Mono's grid keeps the keys typed in a cell from KeyPreview; each new cell editor hands them on.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler e.Control.KeyDown, AddressOf DetailsForm_KeyDown
+        If Main.OnMono Then AddHandler e.Control.KeyDown, AddressOf DetailsForm_KeyDown
     End Sub
 
     Private Sub SelectDetailsDataGridView_ControlRemoved(sender As Object, e As ControlEventArgs) Handles SelectDetailsDataGridView.ControlRemoved
@@ -407,7 +407,7 @@ Public Class DetailsForm
         If e.Button = System.Windows.Forms.MouseButtons.Middle Then
             Try
                 SelectDetailsDataGridView.Columns(e.ColumnIndex).Visible = False
-                If Type.GetType("Mono.Runtime") IsNot Nothing Then SelectDetailsBindingSource.Sort = headersort
+                If Main.OnMono Then SelectDetailsBindingSource.Sort = headersort
             Catch
 
             End Try

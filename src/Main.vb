@@ -4,6 +4,9 @@ Imports Microsoft.Reporting.WinForms
 
 Public Class Main
 
+    ' True when Mono runs the program: the grids' handlers answer its Windows Forms differences.
+    Friend Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
     Sub Errormsg(ByVal a As Exception)
         MsgBox("There was an error occured" & vbNewLine & a.Message, MsgBoxStyle.Critical)
         ' MsgBox is modal, so the screenshot is taken only after the user closes the message.
@@ -313,16 +316,16 @@ Public Class Main
     ''' on a Ctrl shortcut's letter, pressed or released. A list reset while it edits breaks its rows.
     ''' </summary>
     Private Sub PatientsDataGridView_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles PatientsDataGridView.CellBeginEdit
-        e.Cancel = (MouseButtons <> MouseButtons.None Or ModifierKeys.HasFlag(Keys.Control)) And Type.GetType("Mono.Runtime") IsNot Nothing
+        e.Cancel = (MouseButtons <> MouseButtons.None Or ModifierKeys.HasFlag(Keys.Control)) And OnMono
     End Sub
 
     Private Sub Main_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-        e.Handled = PatientsDataGridView.Focused And Type.GetType("Mono.Runtime") IsNot Nothing
+        e.Handled = PatientsDataGridView.Focused And OnMono
     End Sub
 
     Private Sub PatientsDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles PatientsDataGridView.EditingControlShowing
         ' Mono's grid keeps the keys typed in a cell from KeyPreview; each new cell editor hands them on.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then AddHandler e.Control.KeyDown, AddressOf Main_KeyDown
+        If OnMono Then AddHandler e.Control.KeyDown, AddressOf Main_KeyDown
     End Sub
 
     Private Sub PatientsDataGridView_ControlRemoved(ByVal sender As Object, ByVal e As System.Windows.Forms.ControlEventArgs) Handles PatientsDataGridView.ControlRemoved
@@ -342,7 +345,7 @@ Public Class Main
         If e.Button = System.Windows.Forms.MouseButtons.Middle Then
             Try
                 PatientsDataGridView.Columns(e.ColumnIndex).Visible = False
-                If Type.GetType("Mono.Runtime") IsNot Nothing Then PatientsBindingSource.Sort = headersort
+                If OnMono Then PatientsBindingSource.Sort = headersort
 
             Catch
             End Try
