@@ -224,6 +224,8 @@ Public Class Main
     ''' End stops the whole process at once, including the details and report windows.
     ''' </summary>
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+        ' Under Mono, closing this window ends the program through Main_FormClosed.
+        If OnMono Then Close()
         End
     End Sub
 
@@ -239,6 +241,14 @@ Public Class Main
     ''' Closing this form ends the application even when other forms are open.
     ''' </summary>
     Private Sub Main_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Under Mono, End leaves the windows undisposed, and at the end of the process the
+        ' finalizers of their tool strip boxes lay out tool strips whose fonts are already
+        ' finalized, which ends the program with an exception. Disposed windows leave nothing to
+        ' finalize. This window has left OpenForms by now.
+        If OnMono Then
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray : f.Dispose() : Next
+            Dispose()
+        End If
         End
     End Sub
 
