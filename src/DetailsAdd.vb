@@ -132,20 +132,20 @@ Public Class DetailsAdd
                     ' E.R.T prices come last. The Update call below takes a different order and
                     ' has no total, so the two lists cannot be copied between each other.
                     My.Forms.DetailsForm.DetailsTableAdapter1.Insert(My.Forms.DetailsForm.code, AddDate.Value _
-                                                                  , Trim(Replace(TypeText.Text, "'", "''")) _
-                                                                  , Trim(Replace(ComplainText.Text, "'", "''")) _
+                                                                  , Trim(TypeText.Text) _
+                                                                  , Trim(ComplainText.Text) _
                                                                   , Val(WeightText.Text) _
                                                                   , Val(HeightText.Text) _
-                                                                  , Trim(Replace(DiagnosticsText.Text, "'", "''")) _
-                                                                  , Trim(Replace(LabText.Text, "'", "''")) _
-                                                                  , Trim(Replace(ImageText.Text, "'", "''")) _
-                                                                  , Trim(Replace(TreatmentText.Text, "'", "''")) _
+                                                                  , Trim(DiagnosticsText.Text) _
+                                                                  , Trim(LabText.Text) _
+                                                                  , Trim(ImageText.Text) _
+                                                                  , Trim(TreatmentText.Text) _
                                                                   , Decimal.Parse(PriceText.Text) _
-                                                                  , Trim(Replace(SuppliesText.Text, "'", "''")) _
+                                                                  , Trim(SuppliesText.Text) _
                                                                   , totalprice _
-                                                                  , Trim(Replace(HistoryText.Text, "'", "''")) _
-                                                                  , Trim(Replace(ExaminationText.Text, "'", "''")) _
-                                                                  , Trim(Replace(UDHText.Text, "'", "''")) _
+                                                                  , Trim(HistoryText.Text) _
+                                                                  , Trim(ExaminationText.Text) _
+                                                                  , Trim(UDHText.Text) _
                                                                   , Decimal.Parse(EGCText.Text) _
                                                                   , Decimal.Parse(USText.Text) _
                                                                   , Decimal.Parse(ERTPrice.Text))
@@ -164,22 +164,22 @@ Public Class DetailsAdd
                     ' and it selects the record to change. The grid's current row must still be
                     ' the visit loaded in DetailsAdd_Load.
                     My.Forms.DetailsForm.DetailsTableAdapter1.Update(My.Forms.DetailsForm.SelectDetailsDataGridView.CurrentRow.Cells("DetailsCodeColumn").Value, AddDate.Value _
-                                                                  , Trim(Replace(TypeText.Text, "'", "''")) _
-                                                                  , Trim(Replace(ComplainText.Text, "'", "''")) _
+                                                                  , Trim(TypeText.Text) _
+                                                                  , Trim(ComplainText.Text) _
                                                                   , Val(WeightText.Text) _
                                                                   , Val(HeightText.Text) _
-                                                                  , Trim(Replace(DiagnosticsText.Text, "'", "''")) _
-                                                                  , Trim(Replace(LabText.Text, "'", "''")) _
-                                                                  , Trim(Replace(ImageText.Text, "'", "''")) _
-                                                                  , Trim(Replace(TreatmentText.Text, "'", "''")) _
+                                                                  , Trim(DiagnosticsText.Text) _
+                                                                  , Trim(LabText.Text) _
+                                                                  , Trim(ImageText.Text) _
+                                                                  , Trim(TreatmentText.Text) _
                                                                   , Decimal.Parse(PriceText.Text) _
-                                                                  , Trim(Replace(SuppliesText.Text, "'", "''")) _
+                                                                  , Trim(SuppliesText.Text) _
                                                                   , Decimal.Parse(EGCText.Text) _
                                                                   , Decimal.Parse(USText.Text) _
                                                                   , Decimal.Parse(ERTPrice.Text) _
-                                                                  , Trim(Replace(HistoryText.Text, "'", "''")) _
-                                                                  , Trim(Replace(ExaminationText.Text, "'", "''")) _
-                                                                  , Trim(Replace(UDHText.Text, "'", "''")) _
+                                                                  , Trim(HistoryText.Text) _
+                                                                  , Trim(ExaminationText.Text) _
+                                                                  , Trim(UDHText.Text) _
                                                                   , My.Forms.DetailsForm.SelectDetailsDataGridView.CurrentRow.Cells("DetailsIDColumn").Value)
                     MsgBox("Details were Edited successfully!", MsgBoxStyle.Information, "Details")
                     Me.Close()

@@ -110,8 +110,9 @@ Public Class DetailsForm
         Try
             If SelectDetailsToolStripSearchBy.Text <> "" And SelectDetailsToolStripSearchWith.Text <> "" Then
                 ' Single quotes are doubled so the typed text stays one string literal in the
-                ' filter expression.
+                ' filter expression, and brackets, * and % are bracketed so like reads them as text.
                 Dim s As String = Replace(SelectDetailsToolStripSearchWith.Text, "'", "''")
+                s = Regex.Replace(s, "[\[\]*%]", "[$0]")
                 If SelectDetailsToolStripSearchBy.Text = "Code" Then
                     If IsNumeric(SelectDetailsToolStripSearchWith.Text) Then
                         SelectDetailsBindingSource.Filter = "Code = '" & s & "'"
@@ -342,10 +343,9 @@ Public Class DetailsForm
                     ' rows.
                     id = SelectDetailsDataGridView.CurrentRow.Cells("DetailsIDColumn").Value.ToString
                 Else
-                    ' Yes moves to the last row in the current sort and filter order. The grid's
-                    ' current row changes as a side effect.
-                    SelectDetailsBindingSource.MoveLast()
-                    id = SelectDetailsDataGridView.CurrentRow.Cells("DetailsIDColumn").Value.ToString
+                    ' Yes takes the listed visit with the highest Id, the last one entered,
+                    ' whatever the grid's sort.
+                    id = RaldeTraDataDataSet.SelectDetails.Compute("Max(Id)", SelectDetailsBindingSource.Filter).ToString
                 End If
             Else
                 MsgBox("No selection has been found!", MsgBoxStyle.Critical, "Missing Selection")

@@ -33,6 +33,8 @@ Public Class Main
 
             ' The semicolons stand in for colons, which Windows file names cannot hold.
             bitmap.Save(Application.StartupPath & "/Errors/" & Date.Now.ToString("dd-MM-yyyy hh;mm;ss") & ".jpeg", System.Drawing.Imaging.ImageFormat.Jpeg)
+            g.Dispose()
+            bitmap.Dispose()
         Catch ex As Exception
             ' A failed capture is only logged here. Errormsg still goes on to write its own line.
             IO.File.AppendAllText(Application.StartupPath & "\Errors.txt", Date.Now.ToString("dd-MM-yyyy hh;mm;ss") & " : " & ex.Message & vbNewLine)
@@ -131,8 +133,9 @@ Public Class Main
             If PatientToolStripSearchBy.Text <> "" And PatientToolStripSearchWith.Text <> "" Then
                 Dim Tmp As String
                 ' Single quotes are doubled so a value with an apostrophe stays inside the quoted
-                ' filter literal.
+                ' filter literal, and brackets, * and % are bracketed so like reads them as text.
                 Tmp = Replace(PatientToolStripSearchWith.Text, "'", "''")
+                Tmp = Regex.Replace(Tmp, "[\[\]*%]", "[$0]")
                 If PatientToolStripSearchBy.Text = "Code" Then
                     ' Non-numeric text for Code leaves the previous filter in place.
                     If IsNumeric(PatientToolStripSearchWith.Text) Then

@@ -25,8 +25,10 @@ Public Class MedForm
         Try
             If SelectDetailsToolStripSearchBy.Text <> "" And SelectDetailsToolStripSearchWith.Text <> "" Then
                 ' Doubling single quotes keeps the search text inside the filter's quoted literal,
-                ' so O'Neil becomes O''Neil instead of ending the string early.
+                ' so O'Neil becomes O''Neil instead of ending the string early. Brackets, * and %
+                ' are bracketed so like reads them as text.
                 Dim Searchkey As String = Replace(SelectDetailsToolStripSearchWith.Text, "'", "''")
+                Searchkey = Regex.Replace(Searchkey, "[\[\]*%]", "[$0]")
                 If SelectDetailsToolStripSearchBy.Text = "Name" Then
                     MedicinesBindingSource.Filter = "Name like '%" & Searchkey & "%'"
                 ElseIf SelectDetailsToolStripSearchBy.Text = "Ingredients" Then

@@ -42,12 +42,13 @@ Public Class DetailsFormTests
                            f.TypeText.Text = "زيارة"
                            f.EGCText.Text = "50"
                            f.ComplainText.Text = "fever"
+                           f.TreatmentText.Text = "don't drive"
                            f.AddButton.PerformClick()
                        End Sub, "Yes", "OK")
         Press(Details, Keys.F1)
         Assert.That(mode, [Is].EqualTo("Add"))
-        Dim added As DataRow = Db.Query("SELECT Type, Complain, Price, HeartPrice, TotalPrice FROM Details WHERE Code = 1 ORDER BY Id").Rows(2)
-        Assert.That(added.ItemArray, [Is].EqualTo(New Object() {"زيارة", "fever", 150D, 50D, 200D}))
+        Dim added As DataRow = Db.Query("SELECT Type, Complain, Treatment, Price, HeartPrice, TotalPrice FROM Details WHERE Code = 1 ORDER BY Id").Rows(2)
+        Assert.That(added.ItemArray, [Is].EqualTo(New Object() {"زيارة", "fever", "don't drive", 150D, 50D, 200D}))
         Assert.That(Complains(), [Is].EqualTo({"headache", "cough", "fever"}))
         Dialogs.Check()
     End Sub
@@ -76,11 +77,12 @@ Public Class DetailsFormTests
         Dialogs.Answer(Sub(f As Global.RaldeTra.DetailsAdd)
                            loaded = String.Join("|", f.Text, f.TypeText.Text, f.ComplainText.Text, f.WeightText.Text, f.PriceText.Text, f.EGCText.Text, f.UDHText.Text)
                            f.PriceText.Text = "100"
+                           f.HistoryText.Text = "mother's asthma"
                            f.AddButton.PerformClick()
                        End Sub, "Yes", "OK")
         Press(Details, Keys.F2)
         Assert.That(loaded, [Is].EqualTo("Edit|زيارة|headache|70.50|150.0000|50.0000|aspirin"))
-        Assert.That(Db.Query("SELECT Price, TotalPrice FROM Details WHERE Complain = 'headache'").Rows(0).ItemArray, [Is].EqualTo(New Object() {100D, 150D}))
+        Assert.That(Db.Query("SELECT Price, TotalPrice, History FROM Details WHERE Complain = 'headache'").Rows(0).ItemArray, [Is].EqualTo(New Object() {100D, 150D, "mother's asthma"}))
         Assert.That(Column(Grid, "DetailsTotalPriceColumn"), [Is].EqualTo({"150.0000", "30.0000"}))
         ' From the all-patients list the visit keeps its patient, and the list stays whole.
         Press(Forms.Main, Keys.F2)
@@ -221,6 +223,8 @@ Public Class DetailsFormTests
         Assert.That(report.ReportEmbeddedResource, [Is].EqualTo("RaldeTra.Prescription.rdlc"))
         Assert.That(ReportRows(), Has.Length.EqualTo(1).And.All.Contains(" | headache | "))
         Assert.That(Complains(), [Is].EqualTo({"headache", "cough"}), "the filter is cleared afterwards")
+        ' The last visit entered, whatever the grid's sort.
+        Grid.Sort(Grid.Columns("DetailsComplainColumn"), System.ComponentModel.ListSortDirection.Ascending)
         Dialogs.Answer("Yes")
         Press(Details, Keys.F12)
         Assert.That(ReportRows(), Has.Length.EqualTo(1).And.All.Contains(" | cough | "))
