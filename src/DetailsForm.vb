@@ -105,8 +105,8 @@ Public Class DetailsForm
         DetailsSearch.Show()
     End Sub
 
-    Private Sub PatientToolStripSearchBy_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SelectDetailsToolStripSearchBy.SelectedIndexChanged, _
-                                                                                                        SelectDetailsToolStripSearchWith.TextChanged
+    Private Sub SelectDetailsToolStripSearchBy_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SelectDetailsToolStripSearchBy.SelectedIndexChanged, _
+                                                                                                              SelectDetailsToolStripSearchWith.TextChanged
         Try
             If SelectDetailsToolStripSearchBy.Text <> "" And SelectDetailsToolStripSearchWith.Text <> "" Then
                 ' Single quotes are doubled so the typed text stays one string literal in the
