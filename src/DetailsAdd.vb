@@ -1,4 +1,3 @@
-Imports System.Data.OleDb
 ''' <summary>
 ''' One form handles both adding a visit and editing the visit selected in DetailsForm.
 ''' AddButton.Text, set in DetailsAdd_Load, chooses the mode, so its caption must stay exactly "Add"

@@ -1,6 +1,5 @@
 Imports System
 Imports System.Linq
-Imports System.Data.OleDb
 
 Public Class DetailsSearch
 
