@@ -79,16 +79,16 @@ Public Class DetailsForm
     End Sub
 
     Private Sub SelectDetailsBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles SelectDetailsBindingSource.ListChanged
-        Dim TT As Decimal
+        Dim total As Decimal
         Try
-            TT = 0
+            total = 0
             For i = 0 To SelectDetailsDataGridView.Rows.Count - 1
                 ' The sum runs over the grid rows, so only rows passing the current filter count.
                 ' A DBNull cell gives "" and Val("") is 0. For example, rows of 100 and 250.5 show
                 ' "Total Price: 350.50". Val reads only "." as a decimal point.
-                TT += Val(SelectDetailsDataGridView.Rows(i).Cells(DetailsTotalPriceColumn.Name).Value.ToString())
+                total += Val(SelectDetailsDataGridView.Rows(i).Cells(DetailsTotalPriceColumn.Name).Value.ToString())
             Next
-            TotalPriceLabel.Text = "Total Price: " & TT.ToString("N2")
+            TotalPriceLabel.Text = "Total Price: " & total.ToString("N2")
         Catch
             ' Any failure while summing, such as a cell whose Value is Nothing, shows 0 instead of
             ' a partial sum.
@@ -415,12 +415,12 @@ Public Class DetailsForm
     End Sub
 
     ''' <summary>
-    ''' With o True the list loads patient c and adding is allowed. With o False the list is filled
-    ''' for Nothing, code becomes 0 and Add new is disabled.
+    ''' With onepatient True the list loads patient patientcode and adding is allowed. With
+    ''' onepatient False the list is filled for Nothing, code becomes 0 and Add new is disabled.
     ''' </summary>
-    Public Sub filltable(ByVal c As Integer, ByVal o As Boolean)
-        If o Then
-            code = c
+    Public Sub filltable(ByVal patientcode As Integer, ByVal onepatient As Boolean)
+        If onepatient Then
+            code = patientcode
             SelectDetailsTableAdapter1.Fill(RaldeTraDataDataSet.SelectDetails, code)
             BindingNavigatorAddNewItem.Enabled = True
         Else

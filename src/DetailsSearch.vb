@@ -13,10 +13,10 @@ Public Class DetailsSearch
     Private Sub ABillClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ABillClearButton.Click
 
         'clearing the data search for normal bills
-        For Each test As TextBox In Me.Controls.OfType(Of TextBox)()
+        For Each ctrltext As TextBox In Me.Controls.OfType(Of TextBox)()
             ' Range "From" boxes carry Tag "0" and go back to "0"; the other boxes have no Tag and
             ' end up empty.
-            test.Text = test.Tag
+            ctrltext.Text = ctrltext.Tag
         Next
         ' The type combo and the date check are not TextBoxes, so the loop above leaves them
         ' alone.

@@ -7,11 +7,11 @@ Public Class Main
     ' True when Mono runs the program: the grids' handlers answer its Windows Forms differences.
     Friend Shared ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
-    Sub Errormsg(ByVal a As Exception)
-        MsgBox("There was an error occured" & vbNewLine & a.Message, MsgBoxStyle.Critical)
+    Sub Errormsg(ByVal ex As Exception)
+        MsgBox("There was an error occured" & vbNewLine & ex.Message, MsgBoxStyle.Critical)
         ' MsgBox is modal, so the screenshot is taken only after the user closes the message.
         errorcapture()
-        IO.File.AppendAllText(Application.StartupPath & "\Errors.txt", Date.Now.ToString("dd-MM-yyyy hh;mm;ss") & " : " & a.Message & vbNewLine)
+        IO.File.AppendAllText(Application.StartupPath & "\Errors.txt", Date.Now.ToString("dd-MM-yyyy hh;mm;ss") & " : " & ex.Message & vbNewLine)
     End Sub
 
     Sub errorcapture()
@@ -131,33 +131,33 @@ Public Class Main
             ' Both the field and the text must be set. Clearing either one removes the filter. The
             ' handler runs on every keystroke and on every field change.
             If PatientToolStripSearchBy.Text <> "" And PatientToolStripSearchWith.Text <> "" Then
-                Dim Tmp As String
+                Dim Searchkey As String
                 ' Single quotes are doubled so a value with an apostrophe stays inside the quoted
                 ' filter literal, and brackets, * and % are bracketed so like reads them as text.
-                Tmp = Replace(PatientToolStripSearchWith.Text, "'", "''")
-                Tmp = Regex.Replace(Tmp, "[\[\]*%]", "[$0]")
+                Searchkey = Replace(PatientToolStripSearchWith.Text, "'", "''")
+                Searchkey = Regex.Replace(Searchkey, "[\[\]*%]", "[$0]")
                 If PatientToolStripSearchBy.Text = "Code" Then
                     ' Non-numeric text for Code leaves the previous filter in place.
                     If IsNumeric(PatientToolStripSearchWith.Text) Then
-                        PatientsBindingSource.Filter = "Code = '" & Tmp & "'"
+                        PatientsBindingSource.Filter = "Code = '" & Searchkey & "'"
                     End If
 
                 ElseIf PatientToolStripSearchBy.Text = "Name" Then
-                    PatientsBindingSource.Filter = "Name like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "Name like '%" & Searchkey & "%'"
                 ElseIf PatientToolStripSearchBy.Text = "Gender" Then
-                    PatientsBindingSource.Filter = "Gender like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "Gender like '%" & Searchkey & "%'"
                 ElseIf PatientToolStripSearchBy.Text = "Mobile Number" Then
-                    PatientsBindingSource.Filter = "MobileNum like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "MobileNum like '%" & Searchkey & "%'"
                 ElseIf PatientToolStripSearchBy.Text = "Job" Then
-                    PatientsBindingSource.Filter = "Job like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "Job like '%" & Searchkey & "%'"
                 ElseIf PatientToolStripSearchBy.Text = "Marital" Then
-                    PatientsBindingSource.Filter = "Marital like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "Marital like '%" & Searchkey & "%'"
                 ElseIf PatientToolStripSearchBy.Text = "Address" Then
-                    PatientsBindingSource.Filter = "Address like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "Address like '%" & Searchkey & "%'"
                 ElseIf PatientToolStripSearchBy.Text = "History" Then
-                    PatientsBindingSource.Filter = "History like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "History like '%" & Searchkey & "%'"
                 ElseIf PatientToolStripSearchBy.Text = "Notes" Then
-                    PatientsBindingSource.Filter = "Notes like '%" & Tmp & "%'"
+                    PatientsBindingSource.Filter = "Notes like '%" & Searchkey & "%'"
                 End If
             Else
                 PatientsBindingSource.RemoveFilter()
